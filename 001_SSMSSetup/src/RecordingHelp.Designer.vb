@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class RecordingHelp
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
@@ -3157,4 +3173,38 @@ Partial Class RecordingHelp
         Me.ResumeLayout(False)
 
     End Sub
+    Friend WithEvents Button_BackB As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext1 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext8 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic7 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefBack6 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefBack5 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefBack4 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefBack3 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefBack2 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefBack1 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext7 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic9 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext6 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic8 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext5 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext4 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic6 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext3 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic5 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefNext2 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic4 As System.Windows.Forms.Button
+    Friend WithEvents Button_DefPic3 As System.Windows.Forms.Button
+    Friend WithEvents Panel_HideServer As System.Windows.Forms.Panel
+    Friend WithEvents Label_Pic2 As System.Windows.Forms.Label
+    Friend WithEvents Label_Pic1 As System.Windows.Forms.Label
+    Friend WithEvents Button_HideServerPic2 As System.Windows.Forms.Button
+    Friend WithEvents Button_HideServerClose As System.Windows.Forms.Button
+    Friend WithEvents Label_HideServer As System.Windows.Forms.Label
+    Friend WithEvents Button_HideServerPic1 As System.Windows.Forms.Button
+    Friend WithEvents Panel_USB As System.Windows.Forms.Panel
+    Friend WithEvents ButtonCard As System.Windows.Forms.Button
+    Friend WithEvents Button_USB2 As System.Windows.Forms.Button
+    Friend WithEvents Button_USB1 As System.Windows.Forms.Button
+    Friend WithEvents Button_USB_Close As System.Windows.Forms.Button
 End Class

@@ -78,7 +78,7 @@ Partial Public Class RecordingHelp
     ''' is True and sent through RunMyApps instead. RunMyApps clears the flag before it calls Close
     ''' again, so the second pass is let through rather than looping back here.
     ''' </summary>
-    Private Sub RecordingHelp_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub RecordingHelp_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not ShutDown AndAlso FirstUse Then
             If AppsNotRun Then
                 e.Cancel = True
@@ -304,10 +304,10 @@ Partial Public Class RecordingHelp
     Private Sub Button_DefClose_Click(sender As System.Object, e As System.EventArgs) Handles Button_DefClose.Click
         Me.Close()
     End Sub
-    Private Sub Button_USB_Close_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_USB_Close_Click(sender As System.Object, e As System.EventArgs) Handles Button_USB_Close.Click
         Me.Close()
     End Sub
-    Private Sub Button_HideServerClose_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub Button_HideServerClose_Click(sender As System.Object, e As System.EventArgs) Handles Button_HideServerClose.Click
         Me.Close()
     End Sub
     ''' <summary>
@@ -345,7 +345,7 @@ Partial Public Class RecordingHelp
     ''' Runs only in the Normal window state, so minimizing from XRNext leaves the size and place
     ''' alone. The height is 324 scaled for versions above 5 and 330 scaled otherwise.
     ''' </summary>
-    Private Sub RecordingHelp_SizeChanged(sender As Object, e As System.EventArgs)
+    Private Sub RecordingHelp_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
         If WindowState = FormWindowState.Normal Then
             If WinVerNo > 5 Then
                 Me.Height = ScaleUp(324, True)
@@ -357,5 +357,67 @@ Partial Public Class RecordingHelp
             ' a screen 1080 high and a height of 324 give Top = 756.
             Me.Top = My.Computer.Screen.Bounds.Height - Me.Height
         End If
+    End Sub
+
+    Private Sub RecordingHelp_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        SetLabels()
+    End Sub
+
+    Private Sub Timer_Position_Tick(sender As Object, e As System.EventArgs) Handles Timer_Position.Tick
+        RecordingHelp_SizeChanged(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The end of the older branch's first help part: the help goes on with its recording part and
+    ''' the wizard with the recording settings (PhaseNo 1).
+    ''' </summary>
+    Public Sub XPNext()
+        Panel_XPHelp1.Hide()
+        Panel_XPHelp2.Left = 0
+        Panel_XPHelp2.Show()
+        PhaseNo = 1
+    End Sub
+
+    ''' <summary>
+    ''' The newer branch's hand-back, as XRNext, but Button_Skip stays on the wizard to bring the
+    ''' help back.
+    ''' </summary>
+    Public Sub QuitHelp()
+        XRNext()
+        Volume_Setup.Button_Skip.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The steps of a panel stand side by side, 635 design pixels apart: Next moves the panel one
+    ''' step on. The last step hands back to the wizard instead, or closes the help when no wizard
+    ''' is open.
+    ''' </summary>
+    Private Sub Button_Next_Click(sender As System.Object, e As System.EventArgs) Handles Button_Next1.Click, Button_Next2.Click, Button_Next3.Click, Button_Next4.Click, Button_Next5.Click, Button_Next6.Click, _
+            Button_Next7.Click, Button_Next8.Click, Button_Next9.Click, Button_Next10.Click, Button_Next11.Click, Button_XPNext1.Click, _
+            Button_XPNext2.Click, Button_XPNext3.Click, Button_XPNext4.Click, Button_XPNext5.Click, Button_XPNext6.Click, Button_XPNext7.Click, _
+            Button_XRNext1.Click, Button_XRNext2.Click, Button_XRNext3.Click, Button_XRNext4.Click, Button_XRNext5.Click, Button_XRNext6.Click, _
+            Button_XRNext7.Click, Button_DefNext1.Click, Button_DefNext2.Click, Button_DefNext3.Click, Button_DefNext4.Click, Button_DefNext5.Click, _
+            Button_DefNext6.Click, Button_DefNext7.Click, Button_DefNext8.Click
+        If sender Is Button_Next11 Then
+            If Volume_Setup.Visible Then QuitHelp() Else Me.Close()
+        ElseIf sender Is Button_XPNext7 Then
+            XPNext()
+        ElseIf sender Is Button_XRNext7 Then
+            XRNext()
+        Else
+            sender.Parent.Left -= ScaleUp(635, False)
+        End If
+    End Sub
+
+    Private Sub Button_Back_Click(sender As System.Object, e As System.EventArgs) Handles Button_Back1.Click, Button_Back2.Click, Button_Back3.Click, Button_Back4.Click, Button_Back5.Click, Button_Back6.Click, _
+            Button_Back7.Click, Button_Back8.Click, Button_Back9.Click, Button_Back10.Click, Button_BackB.Click, Button_XPBack1.Click, _
+            Button_XPBack2.Click, Button_XPBack3.Click, Button_XPBack4.Click, Button_XPBack5.Click, Button_XRBack1.Click, Button_XRBack2.Click, _
+            Button_XRBack3.Click, Button_XRBack4.Click, Button_XRBack5.Click, Button_DefBack1.Click, Button_DefBack2.Click, Button_DefBack3.Click, _
+            Button_DefBack4.Click, Button_DefBack5.Click, Button_DefBack6.Click, Button_DefBack7.Click, Button_DefBack8.Click
+        sender.Parent.Left += ScaleUp(635, False)
+    End Sub
+
+    Private Sub Button_GoStart_Click(sender As System.Object, e As System.EventArgs) Handles Button_XPGoStart.Click, Button_XRGoStart.Click
+        sender.Parent.Left = 0
     End Sub
 End Class

@@ -277,7 +277,7 @@ Partial Public Class Volume_Setup
             CheckNo = 6
             Button_Record.Enabled = True
 
-            Dim volmanage As New IniFile(Application.StartupPath & "\NORTEZA_vol.ini")
+            Dim volmanage As New IniFile(Application.StartupPath & "\MWA_vol.ini")
             ' InputVol and OutputVol must hold numbers within the slider ranges. The implicit
             ' conversion here and the Value assignments below throw otherwise.
             Dim InputPosition As Long = volmanage.GetString("Volume", "InputVol", Nothing)
@@ -396,7 +396,7 @@ Partial Public Class Volume_Setup
 
     Private Sub Timer_CheckInputs_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_CheckInputs.Tick
 
-        Dim volmanage As New IniFile(Application.StartupPath & "\NORTEZA_vol.ini")
+        Dim volmanage As New IniFile(Application.StartupPath & "\MWA_vol.ini")
 
         ' The timer is stopped first so no tick runs while a step is in progress. Step 3 restarts
         ' it to keep polling until the player stops.
@@ -572,7 +572,7 @@ Partial Public Class Volume_Setup
 
     End Sub
 
-    Private Sub Timer_UseProfile_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer_UseProfile_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer_UseProfile.Tick
         ' Run from a timer started in Shown so the profile question appears after the form is
         ' painted.
         Timer_UseProfile.Stop()
@@ -580,7 +580,7 @@ Partial Public Class Volume_Setup
 
     End Sub
 
-    Private Sub Volume_Setup_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Volume_Setup_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Timer_UseProfile.Start()
     End Sub
 
@@ -597,7 +597,7 @@ Partial Public Class Volume_Setup
         End Try
     End Sub
 
-    Private Sub Timer_StartPlayer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub Timer_StartPlayer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer_StartPlayer.Tick
         ' Polled until playback actually begins, so the recording does not start on silence.
         If MyPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then
             Timer_StartPlayer.Stop()
@@ -611,7 +611,7 @@ Partial Public Class Volume_Setup
         End If
     End Sub
 
-    Private Sub TextBox_RecordingInstructions_GotFocus(sender As Object, e As EventArgs)
+    Private Sub TextBox_RecordingInstructions_GotFocus(sender As Object, e As EventArgs) Handles TextBox_RecordingInstructions.GotFocus
         ' Focus is moved away so the instructions box never holds a caret.
         Button_Continue.Focus()
 
@@ -620,7 +620,7 @@ Partial Public Class Volume_Setup
 #End Region
 
 #Region " Control Objects "
-    Private Sub Timer_VolumeLevel_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Timer_VolumeLevel_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_VolumeLevel.Tick
         Try
             Dim Volumeleft As Integer = VCXWaveIn1.GetVolume(0)
             ' The left-channel level is added to the meter base offset. Read errors are ignored,
@@ -645,7 +645,7 @@ Partial Public Class Volume_Setup
     End Sub
 
     Private Sub NoVoiceFromMix()
-        Dim volmanage As New IniFile(Application.StartupPath & "\NORTEZA_vol.ini")
+        Dim volmanage As New IniFile(Application.StartupPath & "\MWA_vol.ini")
 
         ' Writing Nothing to these keys drops the stored mix selection.
         volmanage.WriteString("Volume", "MixNo2", Nothing)
@@ -685,7 +685,7 @@ Partial Public Class Volume_Setup
 #Region " Buttons "
 
 
-    Private Sub Button_Skip_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button_Skip_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Skip.Click
         SwitchTabs()
 
         Dim Instruction As String = GetVolText(45)
@@ -726,7 +726,7 @@ Partial Public Class Volume_Setup
 
     End Sub
 
-    Private Sub BackgroundWorker_PlayRecord_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub BackgroundWorker_PlayRecord_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker_PlayRecord.DoWork
 
 
         PlayRecord()

@@ -1,5 +1,21 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Volume_Setup
     Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'REMARQUE : la procédure suivante est requise par le Concepteur Windows Form
     'Elle peut être modifiée à l'aide du Concepteur Windows Form.  
@@ -1317,4 +1333,22 @@ Partial Class Volume_Setup
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents CheckBox_VoiceFromMixNo As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_VoiceFromMix As System.Windows.Forms.CheckBox
+    Friend WithEvents Timer_UseProfile As System.Windows.Forms.Timer
+    Friend WithEvents Timer_StartPlayer As System.Windows.Forms.Timer
+    Friend WithEvents Label_ShowMessage_Shadow As System.Windows.Forms.Button
+    Friend WithEvents Label_ShowMessage As System.Windows.Forms.Label
+    Friend WithEvents TestWaveOut As AxVCProX.AxvcproWaveOutDeviceX
+    Friend WithEvents Timer_VolumeLevel As System.Windows.Forms.Timer
+    Friend WithEvents BackgroundWorker_PlayRecord As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Button_Skip As System.Windows.Forms.Button
+    Friend WithEvents LightOn As System.Windows.Forms.Button
+    Friend WithEvents LightOff As System.Windows.Forms.Button
+    Friend WithEvents Button_Picture As System.Windows.Forms.Button
+    Friend WithEvents LinkLabel_Video As System.Windows.Forms.LinkLabel
+    Friend WithEvents TextBox_RecordingInstructions As System.Windows.Forms.TextBox
+    Friend WithEvents Button_USB_Drive As System.Windows.Forms.Button
+    Friend WithEvents Process_Win7Play As System.Diagnostics.Process
+    Friend WithEvents Timer_StartTest As System.Windows.Forms.Timer
 End Class

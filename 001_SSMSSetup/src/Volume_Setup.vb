@@ -4,6 +4,65 @@ Imports NAudio.Wave
 Partial Public Class Volume_Setup
     Inherits Form
 
+    ''' <summary>
+    ''' The window of the system's sound panel, once Timer_VolWindow has found it.
+    ''' </summary>
+    Public VolWindow As ManagedWinapi.Windows.SystemWindow
+
+    ''' <summary>
+    ''' The lines listed in ListBox_DestLines: X is the destination line, Y the source line, or -1
+    ''' for the destination line itself.
+    ''' </summary>
+    Private ReadOnly LineCodes As New List(Of Point)
+
+    Private Sub Volume_Setup_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        PhaseNo = 0
+        CheckNo = 0
+        Started = 0
+        AllowClose = False
+        UsingProfile = False
+        UsingM2 = False
+        Tested = False
+        SLineNo = Nothing
+        SLineNo2 = Nothing
+        DeviceMix = Nothing
+        For i As Integer = 0 To Mixer.MixerCount - 1
+            ListBox_Mixers.Items.Add(Mixer.OpenMixer(i).Name)
+        Next
+        SetButtons()
+    End Sub
+
+    ''' <summary>
+    ''' Steps the wizard on: from the plugs to the sound settings, from there, once the sound panel
+    ''' is open, to the device selection (as the help's last step does), from a selected device to
+    ''' the test, and from the test (PhaseNo 3) to the end.
+    ''' </summary>
+    Private Sub Button_Continue_Click(sender As Object, e As EventArgs) Handles Button_Continue.Click
+        If PhaseNo = 3 Then
+            FinishSetup()
+        ElseIf ListBox_Mixers.Visible Then
+            If SLineNo = Nothing Then
+                Label_DeviceToSelect.Show()
+                Return
+            End If
+            NoMix = (SLineNo2 = Nothing)
+            If WinVerNo > 5 Then NewStuff() Else VolumeControl2 = CType(VolumeControl.GetOcx(), VCProX.IvcproVolumeControl2X)
+            ResetMic()
+            PrepareTest()
+        ElseIf Panel_Inputs.Visible Then
+            Panel_Inputs.Hide()
+            Label_Instructions.Hide()
+            Label_Instructions2.Show()
+            Button_RunSound.Show()
+        ElseIf Not VolWindowIsOpen() Then
+            Button_RunSound_Click(sender, e)
+        ElseIf WinVerNo > 5 Then
+            RecordingHelp.QuitHelp()
+        Else
+            RecordingHelp.XRNext()
+        End If
+    End Sub
+
     'User has failed after as many tries as possible
     Private Sub Button_Fail_Click(sender As Object, e As EventArgs) Handles Button_Fail.Click
         Dim Response As String
@@ -469,6 +528,221 @@ Partial Public Class Volume_Setup
     Private Sub SetLoop()
         UnLink(CType(VCXWaveIn1.GetOcx, VCProX.IvcproProvider), CType(VCXWaveInRiff.GetOcx, VCProX.IvcproConsumer))
         SetLink(CType(VCXWaveIn1.GetOcx, VCProX.IvcproProvider), CType(TestWaveOut.GetOcx, VCProX.IvcproConsumer))
+    End Sub
+
+    ''' <summary>
+    ''' Closing without AllowClose is held back and left to AbortInstall, once the close is over.
+    ''' </summary>
+    Private Sub Volume_Setup_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If Not AllowClose Then
+            e.Cancel = True
+            BeginInvoke(New MethodInvoker(AddressOf AbortInstall))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' With no input device the setup cannot go on; otherwise a saved settings file may be used in
+    ''' place of the manual steps.
+    ''' </summary>
+    Private Sub AskToUseProfile()
+        If GetInputDeviceTotal() = 0 Then
+            InstallationProblem()
+        ElseIf ShowRequest(GetVolText(119), GetVolText(99), GetVolText(100), "", False, 2) = GetVolText(99) Then
+            UseProfile()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Starts the system's sound panel on its recording page. Timer_VolWindow then waits for its
+    ''' window and shows the recording help.
+    ''' </summary>
+    Public Sub ShowWin7Record(ByVal Minimized As Boolean)
+        Process_Win7Record.StartInfo.WindowStyle = If(Minimized, ProcessWindowStyle.Minimized, ProcessWindowStyle.Normal)
+        Process_Win7Record.Start()
+        Timer_VolWindow.Start()
+    End Sub
+
+    ''' <summary>
+    ''' The older branch opens the same panel, with its own help in two parts: the first while
+    ''' PhaseNo is 0, the recording part after XPNext.
+    ''' </summary>
+    Public Sub showXPRecord()
+        RecordingHelp.Panel_XPHelp1.Visible = (PhaseNo = 0)
+        RecordingHelp.Panel_XPHelp2.Visible = (PhaseNo <> 0)
+        ShowWin7Record(False)
+    End Sub
+
+    Private Sub Timer_VolWindow_Tick(sender As Object, e As EventArgs) Handles Timer_VolWindow.Tick
+        Dim Found As ManagedWinapi.Windows.SystemWindow() = ManagedWinapi.Windows.SystemWindow.FilterToplevelWindows(Function(Window) Window.Process.Id = Process_Win7Record.Id)
+        If Found.Length = 0 Then Return
+        Timer_VolWindow.Stop()
+        VolWindow = Found(0)
+        ' The help belongs to the sound settings; during the test the panel opens alone.
+        If PhaseNo < 3 Then
+            RecordingHelp.Show()
+            Button_Skip.Show()
+        End If
+    End Sub
+
+    Public Function VolWindowIsOpen() As Boolean
+        Return VolWindow IsNot Nothing AndAlso Not VolWindow.Process.HasExited
+    End Function
+
+    ''' <summary>
+    ''' The newer branch sets the output level through the endpoint of the default output, where
+    ''' the older one uses VolumeControl2 and the dmm calls.
+    ''' </summary>
+    Private Sub NewStuff()
+        iAudioEndpoint = EndpointVolume.AudioEndpointVolume.DefaultRender
+    End Sub
+
+    Private Sub ListBox_Mixers_Click(sender As Object, e As EventArgs) Handles ListBox_Mixers.Click
+        If ListBox_Mixers.SelectedIndex < 0 Then Return
+        Button_Select.Hide()
+        ListBox_DestLines.Items.Clear()
+        LineCodes.Clear()
+        Dim Lines As List(Of DestinationLine) = Mixer.OpenMixer(ListBox_Mixers.SelectedIndex).DestinationLines
+        For d As Integer = 0 To Lines.Count - 1
+            ListBox_DestLines.Items.Add(Lines(d).Name)
+            LineCodes.Add(New Point(d, -1))
+            For s As Integer = 0 To Lines(d).SourceLines.Count - 1
+                ListBox_DestLines.Items.Add("    " & Lines(d).SourceLines(s).Name)
+                LineCodes.Add(New Point(d, s))
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A line clicked shows its level on TrackBar1 and may then be selected.
+    ''' </summary>
+    Private Sub ListBox_DestLines_Click(sender As Object, e As EventArgs) Handles ListBox_DestLines.Click
+        If ListBox_DestLines.SelectedIndex < 0 Then Return
+        Dim Pick As Point = LineCodes(ListBox_DestLines.SelectedIndex)
+        Dim Destination As DestinationLine = Mixer.OpenMixer(ListBox_Mixers.SelectedIndex).DestinationLines(Pick.X)
+        Dim Line As MixerLine = If(Pick.Y < 0, CType(Destination, MixerLine), Destination.SourceLines(Pick.Y))
+        TrackBar1.Maximum = Line.VolumeControl.Maximum
+        TrackBar1.TickFrequency = TrackBar1.Maximum / 10
+        TrackBar1.Value = Line.VolumeControl.Values(0)
+        TrackBar1.Show()
+        Label_Device.Text = ListBox_Mixers.Text
+        Label_Selection.Text = Line.Name
+        Label_Device.Show()
+        Label_Selection.Show()
+        Button_Select.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The first line selected becomes the primary input, the second the secondary one; without a
+    ''' secondary input, Button_Fail goes on to the test.
+    ''' </summary>
+    Private Sub Button_Select_Click(sender As Object, e As EventArgs) Handles Button_Select.Click
+        Dim Pick As Point = LineCodes(ListBox_DestLines.SelectedIndex)
+        If SLineNo = Nothing Then
+            MixNo = ListBox_Mixers.SelectedIndex
+            DLineNo = Pick.X
+            MLineNo = Pick.X
+            SLineNo = If(Pick.Y < 0, CStr(120), CStr(Pick.Y))
+            Mic_Input = Pick.Y
+            DeviceMic = ListBox_Mixers.Text
+            Label_Secondary.Show()
+            Button_Fail.Text = GetVolText(36)
+        Else
+            MixNo2 = ListBox_Mixers.SelectedIndex
+            DLineNo2 = Pick.X
+            MLineNo2 = Pick.X
+            UsingM2 = Pick.Y < 0
+            SLineNo2 = If(UsingM2, "M" & Pick.X, CStr(Pick.Y))
+            Mix_Input = Pick.Y
+            DeviceMix = ListBox_Mixers.Text
+            Button_Select.Hide()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Starts a recording, or ends the one under way; during the automatic checks (CheckNo below
+    ''' 4) ending it hands back to Timer_CheckInputs.
+    ''' </summary>
+    Private Sub Button_Record_Click(sender As Object, e As EventArgs) Handles Button_Record.Click
+        If Not VCXWaveIn1.Active Then
+            StartRecord()
+            Button_Record.Text = GetVolText(98)
+            Return
+        End If
+        EndRecord()
+        Button_Record.Text = GetVolText(97)
+        Button_Play.Enabled = True
+        If CheckNo < 4 Then Timer_CheckInputs.Start()
+    End Sub
+
+    Private Sub Button_Play_Click(sender As Object, e As EventArgs) Handles Button_Play.Click
+        If Not BackgroundWorker_PlayRecord.IsBusy Then BackgroundWorker_PlayRecord.RunWorkerAsync()
+    End Sub
+
+    ''' <summary>
+    ''' Once the last clip of the automatic checks is played back, the test goes on by hand, as it
+    ''' does without a mix input: a recording made then lets the wizard continue.
+    ''' </summary>
+    Private Sub BackgroundWorker_PlayRecord_RunWorkerCompleted(sender As Object, e As ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker_PlayRecord.RunWorkerCompleted
+        If CheckNo <> 3 Then Return
+        Label_ShowMessage.Hide()
+        Label_ShowMessage_Shadow.Hide()
+        Button_Record.Enabled = True
+        Button_Play.Enabled = True
+        Label_RecordingInstructions.Text = GetVolText(150)
+        CheckNo = 4
+    End Sub
+
+    ''' <summary>
+    ''' Applies the levels the sliders took from the settings file: the secondary line follows
+    ''' TrackBar_TestMix and the output TrackBar_Test. The wizard may then close without asking.
+    ''' </summary>
+    Private Sub Timer_SetControls_Tick(sender As Object, e As EventArgs) Handles Timer_SetControls.Tick
+        Timer_SetControls.Stop()
+        If NoMix = False Then SetLevel(If(UsingM2, CType(m_line2, MixerLine), s_line2), TrackBar_TestMix.Value)
+        If WinVerNo > 5 Then
+            iAudioEndpoint.SetMasterVolumeLevelScalar(TrackBar_Test.Value / 100, Guid.Empty)
+        Else
+            dmm_SetVolume(DEVICE_STATEMASK_ALL, TrackBar_Test.Value)
+        End If
+        AllowClose = True
+    End Sub
+
+    Private Sub SetLevel(ByVal Line As MixerLine, ByVal Level As Integer)
+        Dim Values(CType(Line.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+        For i As Integer = 0 To Values.Length - 1
+            Values(i) = Level
+        Next
+        Line.VolumeControl.Values = Values
+    End Sub
+
+    ''' <summary>
+    ''' The end of the wizard: writes the settings that UseProfile reads back, removing the mix
+    ''' input's when there is none, reports the setup to Start_Form and closes.
+    ''' </summary>
+    Private Sub FinishSetup()
+        Dim IniF As New IniFile(Application.StartupPath & "\MWA_vol.ini")
+        IniF.WriteString("Volume", "MixNo", CStr(MixNo))
+        IniF.WriteString("Volume", "DLineNo", CStr(DLineNo))
+        IniF.WriteString("Volume", "SLineNo", If(SLineNo = 120, "M" & MLineNo, SLineNo))
+        IniF.WriteString("Volume", "DeviceMic", DeviceMic)
+        IniF.WriteString("Volume", "InputVol", CStr(TrackBar1.Value))
+        IniF.WriteString("Volume", "OutputVol", CStr(TrackBar_Test.Value))
+        IniF.WriteString("Volume", "DeviceTotal", CStr(GetInputDeviceTotal()))
+        IniF.WriteString("Volume", "IntercomType", CStr(IntercomType))
+        IniF.WriteString("Volume", "MixNo2", If(NoMix, Nothing, CStr(MixNo2)))
+        IniF.WriteString("Volume", "DLineNo2", If(NoMix, Nothing, CStr(DLineNo2)))
+        IniF.WriteString("Volume", "SLineNo2", If(NoMix, Nothing, SLineNo2))
+        IniF.WriteString("Volume", "DeviceMix", If(NoMix, Nothing, DeviceMix))
+        IniF.WriteString("Volume", "Differential", If(NoMix Or TrackBar_TestMix.Value = 0, Nothing, CStr(TrackBar1.Value / TrackBar_TestMix.Value)))
+        If WinVerNo = 5 Then
+            IniF.WriteString("Volume", "RecDevice", VCXWaveIn1.GetDeviceName(0))
+            IniF.WriteString("Volume", "RecSource", CStr(Mic_Input))
+            IniF.WriteString("Volume", "Recsource2", If(NoMix, Nothing, CStr(Mix_Input)))
+        End If
+        ClearWaveFiles()
+        Start_Form.IsSetupComplete()
+        AllowClose = True
+        Me.Close()
     End Sub
 
 

@@ -1,0 +1,14 @@
+' STAND-IN for the programs that the setup starts: the system's sound panel (rundll32.exe) and the
+' companion program (syswimap.exe). It says that it ran, on its output and in a small window, and
+' stays up until it is closed.
+Module StandIn
+
+    Sub Main(ByVal Args As String())
+        Dim Said As String = IO.Path.GetFileName(Reflection.Assembly.GetEntryAssembly().Location) & " ran " & String.Join(" ", Args)
+        Console.WriteLine(Said)
+        Dim Window As New Form With {.Text = Said, .Width = 400, .Height = 100}
+        Window.Controls.Add(New Label With {.Text = Said, .Dock = DockStyle.Fill})
+        Application.Run(Window)
+    End Sub
+
+End Module

@@ -1,0 +1,29 @@
+Imports System.IO
+
+''' <summary>
+''' The files the programs keep in their folder, and their state, set back before each test.
+''' </summary>
+Public Module Program
+
+    Public ReadOnly Folder As String = Windows.Forms.Application.StartupPath
+
+    Public Function InFolder(ByVal Name As String) As String
+        Return Path.Combine(Folder, Name)
+    End Function
+
+    ''' <summary>
+    ''' No settings files, English, the newer branch, the program folder as working folder (where
+    ''' the sound panel's stand-in is found), and a data folder of its own.
+    ''' </summary>
+    Public Sub Reset()
+        For Each Name As String In {"MWA_vol.ini", "SSMS.ini", "msgin.rtf", "msgout.rtf"}
+            File.Delete(InFolder(Name))
+        Next
+        SSMS_Setup.Common.DefaultLanguage = "ENGLISH"
+        ZalroTra.Common.DefaultLanguage = "ENGLISH"
+        SSMS_Setup.WinVerNo = 6
+        Environment.CurrentDirectory = Folder
+        SSMS_Setup.saverep = Path.Combine(Path.GetTempPath(), "tests-" & Guid.NewGuid().ToString("N"), "SSMS") & "\"
+    End Sub
+
+End Module
