@@ -7,7 +7,8 @@ Public Class InfoTests
     ''' working folder: the help page of Language is made such a file, which notes that it ran.
     ''' </summary>
     Private Shared Function MakeHelpPage(ByVal Language As String) As String
-        Dim Working As String = Path.Combine(Path.GetTempPath(), "tests-" & Guid.NewGuid().ToString("N"))
+        Dim Working As String = Path.Combine(Path.GetTempPath(), "tests", "web")
+        If Directory.Exists(Working) Then Directory.Delete(Working, True)
         Dim Page As String = Path.Combine(Working, "https:", "www.branelio.com", "Help", Language, "SSMS_Win11", "index.html")
         Directory.CreateDirectory(Path.GetDirectoryName(Page))
         File.WriteAllText(Page, "#!/bin/sh" & vbLf & "echo ""$0"" > """ & Working & "/opened""" & vbLf)

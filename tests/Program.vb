@@ -23,7 +23,9 @@ Public Module Program
         ZalroTra.Common.DefaultLanguage = "ENGLISH"
         SSMS_Setup.WinVerNo = 6
         Environment.CurrentDirectory = Folder
-        SSMS_Setup.saverep = Path.Combine(Path.GetTempPath(), "tests-" & Guid.NewGuid().ToString("N"), "SSMS") & "\"
+        Dim Data As String = Path.Combine(Path.GetTempPath(), "tests", "SSMS")
+        If Directory.Exists(Data) Then Directory.Delete(Data, True)
+        SSMS_Setup.saverep = Data & "\"
     End Sub
 
 End Module

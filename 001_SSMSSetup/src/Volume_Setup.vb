@@ -23,6 +23,8 @@ Partial Public Class Volume_Setup
         UsingProfile = False
         UsingM2 = False
         Tested = False
+        Independent = False
+        IntercomType = 0
         SLineNo = Nothing
         SLineNo2 = Nothing
         DeviceMix = Nothing
