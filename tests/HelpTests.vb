@@ -1,0 +1,193 @@
+Imports System.IO
+Imports SSMS_Setup
+
+Public Class HelpTests
+
+    Private Shared ReadOnly Property Forms As SSMS_Setup.My.MyProject.MyForms
+        Get
+            Return SSMS_Setup.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Opens the audio setup from the main window and its sound settings, which show the help.
+    ''' </summary>
+    Private Shared Function OpenHelp() As Volume_Setup
+        Dim Asked As New Answers("No")
+        Forms.Start_Form.Show()
+        Forms.Start_Form.Button_VolSetup.PerformClick()
+        Assert.True(UI.WaitFor(Function() Asked.Left = 0))
+        Dim Wizard As Volume_Setup = Forms.Volume_Setup
+        Wizard.Button_Continue.PerformClick()
+        Wizard.Button_RunSound.PerformClick()
+        Assert.True(UI.WaitFor(Function() Forms.RecordingHelp.Visible))
+        Return Wizard
+    End Function
+
+    Private Shared Sub Click(ByVal Name As String)
+        DirectCast(Forms.RecordingHelp.Controls.Find(Name, True)(0), Button).PerformClick()
+    End Sub
+
+    <Theory>
+    <InlineData(5)>
+    <InlineData(6)>
+    Public Sub HelpStepsOnAndBackAndItsLastStepHandsBackToTheWizard(ByVal Version As Integer)
+        UI.Run(Sub()
+                   Program.Reset()
+                   WinVerNo = Version
+                   Dim Wizard As Volume_Setup = OpenHelp()
+                   Dim Help As RecordingHelp = Forms.RecordingHelp
+                   Dim StepWidth As Integer = ScaleUp(635, False)
+                   If Version = 5 Then
+                       Assert.Equal(GetVolText(68), Help.Label_XP1.Text)
+                       Click("Button_XPNext1")
+                       Click("Button_XPNext2")
+                       Assert.Equal(-2 * StepWidth, Help.Panel_XPHelp1.Left)
+                       Click("Button_XPBack2")
+                       Assert.Equal(-StepWidth, Help.Panel_XPHelp1.Left)
+                       Click("Button_XPGoStart")
+                       Assert.Equal(0, Help.Panel_XPHelp1.Left)
+                       Click("Button_XPNext7")
+                       Assert.True(Help.Panel_XPHelp2.Visible)
+                       Assert.Equal(1, PhaseNo)
+                       Click("Button_XRNext1")
+                       Assert.Equal(-StepWidth, Help.Panel_XPHelp2.Left)
+                       Click("Button_XRNext7")
+                       Assert.False(Wizard.Button_Skip.Visible)
+                   Else
+                       Assert.Equal(GetVolText(57), Help.Label1.Text)
+                       Assert.Equal(GetVolText(32), Help.Label_Next11.Text)
+                       For Number As Integer = 1 To 10
+                           Click("Button_Next" & Number)
+                       Next
+                       Assert.Equal(-10 * StepWidth, Help.Panel_Help.Left)
+                       Click("Button_Back10")
+                       Assert.Equal(-9 * StepWidth, Help.Panel_Help.Left)
+                       Click("Button_Next11")
+                       Assert.True(Wizard.Button_Skip.Visible)
+                   End If
+                   Assert.True(Wizard.ListBox_Mixers.Visible)
+                   Assert.Equal(New Point(ScaleUp(500, False), ScaleUp(400, True)), Wizard.VolWindow.Location)
+               End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData(5)>
+    <InlineData(6)>
+    Public Sub SkipSkipsTheHelpAndBringsItBack(ByVal Version As Integer)
+        UI.Run(Sub()
+                   Program.Reset()
+                   WinVerNo = Version
+                   Dim Wizard As Volume_Setup = OpenHelp()
+                   Dim Help As RecordingHelp = Forms.RecordingHelp
+                   Wizard.Button_Skip.PerformClick()
+                   Assert.Equal("Explanations", Wizard.Button_Skip.Text)
+                   If Version = 5 Then
+                       Assert.True(Help.Panel_XPHelp2.Visible)
+                       Assert.Equal(1, PhaseNo)
+                   Else
+                       Assert.True(Wizard.ListBox_Mixers.Visible)
+                   End If
+                   Wizard.Button_Skip.PerformClick()
+                   Assert.Equal(GetVolText(45), Wizard.Button_Skip.Text)
+                   Assert.Equal(FormWindowState.Normal, Help.WindowState)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpKeepsToTheBottomLeftOfTheScreen()
+        UI.Run(Sub()
+                   Program.Reset()
+                   OpenHelp()
+                   Dim Help As RecordingHelp = Forms.RecordingHelp
+                   Help.Location = New Point(200, 100)
+                   Assert.True(UI.WaitFor(Function() Help.Left = 0))
+                   Assert.Equal(ScaleUp(324, True), Help.Height)
+                   Assert.Equal(Screen.PrimaryScreen.Bounds.Height - Help.Height, Help.Top)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirstUseGoesFromTheCompleteAudioSetupToTheCompanionProgram()
+        UI.Run(Sub()
+                   Program.Reset()
+                   Forms.Start_Form.Show()
+                   File.WriteAllText(Program.InFolder("MWA_vol.ini"), "[Volume]" & vbLf & "IntercomType=2")
+                   Forms.Start_Form.IsSetupComplete()
+                   Dim DefenderHelp As RecordingHelp = Forms.RecordingHelp
+                   Assert.True(DefenderHelp.Visible)
+                   Assert.True(DefenderHelp.Panel_DefHelp.Visible)
+                   Assert.Equal(GetVolText(94), DefenderHelp.Label_DefClose.Text)
+                   Click("Button_DefNext1")
+                   Assert.Equal(-ScaleUp(635, False), DefenderHelp.Panel_DefHelp.Left)
+                   Click("Button_DefBack1")
+                   Assert.Equal(0, DefenderHelp.Panel_DefHelp.Left)
+
+                   Click("Button_DefClose")
+                   Assert.True(UI.WaitFor(Function() Forms.RecordingHelp.Visible AndAlso Forms.RecordingHelp.Panel_Unblock.Visible))
+                   Dim Firewall As RecordingHelp = Forms.RecordingHelp
+                   Assert.True(Firewall.AppsNotRun)
+                   Firewall.Close()
+                   Assert.True(UI.WaitFor(Function() Not Firewall.Visible))
+                   Assert.Equal("Yes", New IniFile(Program.InFolder("SSMS.ini")).GetString("Settings", "RunOnce", ""))
+                   Assert.Equal(Program.InFolder("syswimap.exe"), Firewall.Process_syswimap.StartInfo.FileName.Replace("\", "/"))
+                   Assert.False(Firewall.Process_syswimap.HasExited)
+                   Forms.Start_Form.IsSetupComplete()
+                   Assert.Equal("Yes", Forms.Start_Form.TextBox_Setup.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FirewallPanelRunsTheCompanionProgramUnlessItsButtonReadsClose()
+        UI.Run(Sub()
+                   Program.Reset()
+                   Dim Help As RecordingHelp = Forms.RecordingHelp
+                   Help.AppsNotRun = True
+                   Help.Panel_Unblock.Show()
+                   Help.Show()
+                   Help.Button_RunApp.Text = GetText(46)
+                   Help.Button_RunApp.PerformClick()
+                   Assert.True(UI.WaitFor(Function() Not Help.Visible))
+                   Assert.Equal("Yes", New IniFile(Program.InFolder("SSMS.ini")).GetString("Settings", "RunOnce", ""))
+                   Assert.Throws(Of InvalidOperationException)(Function() Help.Process_syswimap.Id)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HelpClosesWithoutHandingBackUnlessTheFirstUseAwaitsIt()
+        UI.Run(Sub()
+                   Program.Reset()
+                   Dim Help As RecordingHelp = Forms.RecordingHelp
+                   Help.SetDefLabels()
+                   Help.Panel_DefHelp.Show()
+                   Help.Show()
+                   Help.Close()
+                   Assert.False(Forms.Start_Form.RunTheApps)
+                   Assert.False(Forms.Start_Form.Timer_UVNCSetup.Enabled)
+
+                   Help = Forms.RecordingHelp
+                   Help.AppsNotRun = True
+                   Help.Show()
+                   ShutDown = True
+                   Try
+                       Help.Close()
+                   Finally
+                       ShutDown = False
+                   End Try
+                   Assert.False(Help.Visible)
+                   Assert.False(File.Exists(Program.InFolder("SSMS.ini")))
+
+                   File.WriteAllText(Program.InFolder("SSMS.ini"), "[Settings]" & vbLf & "RunOnce=Yes")
+                   File.WriteAllText(Program.InFolder("MWA_vol.ini"), "[Volume]" & vbLf & "IntercomType=2")
+                   Forms.Start_Form.Show()
+                   Assert.False(Forms.RecordingHelp.Visible)
+                   Help = Forms.RecordingHelp
+                   Forms.Start_Form.AntiSpyShown = True
+                   Help.Panel_DefHelp.Show()
+                   Help.Show()
+                   Help.Close()
+                   Assert.False(Forms.Start_Form.RunTheApps)
+               End Sub)
+    End Sub
+
+End Class
