@@ -24,8 +24,21 @@ Public Class HelpTests
         Return Wizard
     End Function
 
+    Private Shared Function Find(ByVal Name As String) As Button
+        Return DirectCast(Forms.RecordingHelp.Controls.Find(Name, True)(0), Button)
+    End Function
+
     Private Shared Sub Click(ByVal Name As String)
-        DirectCast(Forms.RecordingHelp.Controls.Find(Name, True)(0), Button).PerformClick()
+        Find(Name).PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The step of a panel shown is the one whose Next button stands where the first step's does,
+    ''' within a tenth of a step (the steps are drawn a pixel or so apart from an even spacing).
+    ''' </summary>
+    Private Shared Sub AssertShown(ByVal Shown As String, ByVal First As String)
+        Dim Tenth As Integer = (Find("Button_Next2").Left - Find("Button_Next1").Left) \ 10
+        Assert.InRange(Find(Shown).Left + Find(Shown).Parent.Left, Find(First).Left - Tenth, Find(First).Left + Tenth)
     End Sub
 
     <Theory>
@@ -37,21 +50,20 @@ Public Class HelpTests
                    WinVerNo = Version
                    Dim Wizard As Volume_Setup = OpenHelp()
                    Dim Help As RecordingHelp = Forms.RecordingHelp
-                   Dim StepWidth As Integer = ScaleUp(635, False)
                    If Version = 5 Then
                        Assert.Equal(GetVolText(68), Help.Label_XP1.Text)
                        Click("Button_XPNext1")
                        Click("Button_XPNext2")
-                       Assert.Equal(-2 * StepWidth, Help.Panel_XPHelp1.Left)
+                       AssertShown("Button_XPNext3", "Button_XPNext1")
                        Click("Button_XPBack2")
-                       Assert.Equal(-StepWidth, Help.Panel_XPHelp1.Left)
+                       AssertShown("Button_XPNext2", "Button_XPNext1")
                        Click("Button_XPGoStart")
                        Assert.Equal(0, Help.Panel_XPHelp1.Left)
                        Click("Button_XPNext7")
                        Assert.True(Help.Panel_XPHelp2.Visible)
                        Assert.Equal(1, PhaseNo)
                        Click("Button_XRNext1")
-                       Assert.Equal(-StepWidth, Help.Panel_XPHelp2.Left)
+                       AssertShown("Button_XRNext2", "Button_XRNext1")
                        Click("Button_XRNext7")
                        Assert.False(Wizard.Button_Skip.Visible)
                    Else
@@ -60,12 +72,13 @@ Public Class HelpTests
                        For Number As Integer = 1 To 10
                            Click("Button_Next" & Number)
                        Next
-                       Assert.Equal(-10 * StepWidth, Help.Panel_Help.Left)
+                       AssertShown("Button_Next11", "Button_Next1")
                        Click("Button_Back10")
-                       Assert.Equal(-9 * StepWidth, Help.Panel_Help.Left)
+                       AssertShown("Button_Next10", "Button_Next1")
                        Click("Button_Next11")
-                       Assert.True(Wizard.Button_Skip.Visible)
+                       Assert.False(Help.Visible)
                    End If
+                   Assert.False(Wizard.Button_Skip.Visible)
                    Assert.True(Wizard.ListBox_Mixers.Visible)
                    Assert.Equal(New Point(ScaleUp(500, False), ScaleUp(400, True)), Wizard.VolWindow.Location)
                End Sub)
@@ -81,16 +94,19 @@ Public Class HelpTests
                    Dim Wizard As Volume_Setup = OpenHelp()
                    Dim Help As RecordingHelp = Forms.RecordingHelp
                    Wizard.Button_Skip.PerformClick()
-                   Assert.Equal("Explanations", Wizard.Button_Skip.Text)
                    If Version = 5 Then
                        Assert.True(Help.Panel_XPHelp2.Visible)
                        Assert.Equal(1, PhaseNo)
+                       Assert.Equal("Explanations", Wizard.Button_Skip.Text)
+                       Wizard.Button_Skip.PerformClick()
+                       Assert.Equal(GetVolText(45), Wizard.Button_Skip.Text)
+                       Assert.Equal(FormWindowState.Normal, Help.WindowState)
+                       Wizard.Button_Skip.PerformClick()
                    Else
-                       Assert.True(Wizard.ListBox_Mixers.Visible)
+                       Assert.False(Help.Visible)
                    End If
-                   Wizard.Button_Skip.PerformClick()
-                   Assert.Equal(GetVolText(45), Wizard.Button_Skip.Text)
-                   Assert.Equal(FormWindowState.Normal, Help.WindowState)
+                   Assert.True(Wizard.ListBox_Mixers.Visible)
+                   Assert.False(Wizard.Button_Skip.Visible)
                End Sub)
     End Sub
 
@@ -119,7 +135,7 @@ Public Class HelpTests
                    Assert.True(DefenderHelp.Panel_DefHelp.Visible)
                    Assert.Equal(GetVolText(94), DefenderHelp.Label_DefClose.Text)
                    Click("Button_DefNext1")
-                   Assert.Equal(-ScaleUp(635, False), DefenderHelp.Panel_DefHelp.Left)
+                   AssertShown("Button_DefNext2", "Button_DefNext1")
                    Click("Button_DefBack1")
                    Assert.Equal(0, DefenderHelp.Panel_DefHelp.Left)
 

@@ -379,18 +379,25 @@ Partial Public Class RecordingHelp
     End Sub
 
     ''' <summary>
-    ''' The newer branch's hand-back, as XRNext, but Button_Skip stays on the wizard to bring the
-    ''' help back.
+    ''' The newer branch's hand-back: as XRNext, and the help, which has no other part, closes.
     ''' </summary>
     Public Sub QuitHelp()
         XRNext()
-        Volume_Setup.Button_Skip.Show()
+        Me.Close()
     End Sub
 
     ''' <summary>
-    ''' The steps of a panel stand side by side, 635 design pixels apart: Next moves the panel one
-    ''' step on. The last step hands back to the wizard instead, or closes the help when no wizard
-    ''' is open.
+    ''' The steps of every panel stand side by side, as far apart as the first two Next buttons.
+    ''' </summary>
+    Private ReadOnly Property StepWidth As Integer
+        Get
+            Return Button_Next2.Left - Button_Next1.Left
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Next moves its panel one step on. The last step hands back to the wizard instead, or closes
+    ''' the help when no wizard is open.
     ''' </summary>
     Private Sub Button_Next_Click(sender As System.Object, e As System.EventArgs) Handles Button_Next1.Click, Button_Next2.Click, Button_Next3.Click, Button_Next4.Click, Button_Next5.Click, Button_Next6.Click, _
             Button_Next7.Click, Button_Next8.Click, Button_Next9.Click, Button_Next10.Click, Button_Next11.Click, Button_XPNext1.Click, _
@@ -405,7 +412,7 @@ Partial Public Class RecordingHelp
         ElseIf sender Is Button_XRNext7 Then
             XRNext()
         Else
-            sender.Parent.Left -= ScaleUp(635, False)
+            sender.Parent.Left -= StepWidth
         End If
     End Sub
 
@@ -414,7 +421,7 @@ Partial Public Class RecordingHelp
             Button_XPBack2.Click, Button_XPBack3.Click, Button_XPBack4.Click, Button_XPBack5.Click, Button_XRBack1.Click, Button_XRBack2.Click, _
             Button_XRBack3.Click, Button_XRBack4.Click, Button_XRBack5.Click, Button_DefBack1.Click, Button_DefBack2.Click, Button_DefBack3.Click, _
             Button_DefBack4.Click, Button_DefBack5.Click, Button_DefBack6.Click, Button_DefBack7.Click, Button_DefBack8.Click
-        sender.Parent.Left += ScaleUp(635, False)
+        sender.Parent.Left += StepWidth
     End Sub
 
     Private Sub Button_GoStart_Click(sender As System.Object, e As System.EventArgs) Handles Button_XPGoStart.Click, Button_XRGoStart.Click
