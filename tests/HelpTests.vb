@@ -3,20 +3,11 @@ Imports SSMS_Setup
 
 Public Class HelpTests
 
-    Private Shared ReadOnly Property Forms As SSMS_Setup.My.MyProject.MyForms
-        Get
-            Return SSMS_Setup.My.MyProject.Forms
-        End Get
-    End Property
-
     ''' <summary>
     ''' Opens the audio setup from the main window and its sound settings, which show the help.
     ''' </summary>
     Private Shared Function OpenHelp() As Volume_Setup
-        Dim Asked As New Answers("No")
-        Forms.Start_Form.Show()
-        Forms.Start_Form.Button_VolSetup.PerformClick()
-        Assert.True(UI.WaitFor(Function() Asked.Left = 0))
+        OpenWizard("No")
         Dim Wizard As Volume_Setup = Forms.Volume_Setup
         Wizard.Button_Continue.PerformClick()
         Wizard.Button_RunSound.PerformClick()

@@ -26,7 +26,6 @@ Public Class InfoTests
                    Try
                        SSMS_Setup.Common.DefaultLanguage = "FRANÇAIS"
                        Dim Opened As String = MakeHelpPage("fr")
-                       Dim Forms = SSMS_Setup.My.MyProject.Forms
                        Forms.Info.Show()
                        Assert.Equal("Informations", Forms.Info.Text)
                        Assert.Equal("Première utilisation du programme", Forms.Info.Label1.Text)
@@ -49,7 +48,6 @@ Public Class InfoTests
                    Program.Reset()
                    SSMS_Setup.Common.DefaultLanguage = "ITALIANO"
                    MakeHelpPage("en")
-                   Dim Forms = SSMS_Setup.My.MyProject.Forms
                    Forms.Info.Show()
                    Assert.Equal("Information", Forms.Info.Text)
                    Assert.Equal("Running the program for the first time", Forms.Info.Label1.Text)

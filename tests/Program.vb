@@ -7,6 +7,27 @@ Public Module Program
 
     Public ReadOnly Folder As String = Windows.Forms.Application.StartupPath
 
+    ''' <summary>
+    ''' The setup program's forms, as its own code names them.
+    ''' </summary>
+    Friend ReadOnly Property Forms As SSMS_Setup.My.MyProject.MyForms
+        Get
+            Return SSMS_Setup.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Opens the audio setup from the main window, as the user does; the answers given are used
+    ''' in turn for its questions, the first being whether to use a saved settings file.
+    ''' </summary>
+    Public Function OpenWizard(ParamArray Captions As String()) As Answers
+        Dim Asked As New Answers(Captions)
+        Forms.Start_Form.Show()
+        Forms.Start_Form.Button_VolSetup.PerformClick()
+        Xunit.Assert.True(UI.WaitFor(Function() Asked.Asked.Count > 0))
+        Return Asked
+    End Function
+
     Public Function InFolder(ByVal Name As String) As String
         Return Path.Combine(Folder, Name)
     End Function

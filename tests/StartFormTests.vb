@@ -7,14 +7,11 @@ Public Class StartFormTests
     Public Sub MainWindowShowsTheSetupStatusAndOpensTheAudioSetupAndTheInformation()
         UI.Run(Sub()
                    Program.Reset()
-                   Dim Forms = SSMS_Setup.My.MyProject.Forms
                    Forms.Start_Form.Show()
                    Assert.Equal("No", Forms.Start_Form.TextBox_VolSetup.Text)
                    Assert.Equal("No", Forms.Start_Form.TextBox_Setup.Text)
 
-                   Dim Asked As New Answers("No")
-                   Forms.Start_Form.Button_VolSetup.PerformClick()
-                   Assert.True(UI.WaitFor(Function() Asked.Left = 0))
+                   OpenWizard("No")
                    Assert.True(Forms.Volume_Setup.Visible)
                    Forms.Start_Form.Button_Info.PerformClick()
                    Assert.True(Forms.Info.Visible)
@@ -23,7 +20,6 @@ Public Class StartFormTests
                    Program.Reset()
                    IO.File.WriteAllText(Program.InFolder("MWA_vol.ini"), "[Volume]" & vbCrLf & "IntercomType=2")
                    IO.File.WriteAllText(Program.InFolder("SSMS.ini"), "[Settings]" & vbCrLf & "RunOnce=Yes")
-                   Dim Forms = SSMS_Setup.My.MyProject.Forms
                    Forms.Start_Form.Show()
                    Assert.Equal("Yes", Forms.Start_Form.TextBox_VolSetup.Text)
                    Assert.Equal("Yes", Forms.Start_Form.TextBox_Setup.Text)

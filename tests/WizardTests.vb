@@ -4,24 +4,6 @@ Imports ManagedWinapi.Audio.Mixer
 
 Public Class WizardTests
 
-    Private Shared ReadOnly Property Forms As SSMS_Setup.My.MyProject.MyForms
-        Get
-            Return SSMS_Setup.My.MyProject.Forms
-        End Get
-    End Property
-
-    ''' <summary>
-    ''' Opens the audio setup from the main window, as the user does; the answers given are used
-    ''' in turn for its questions, the first being whether to use a saved settings file.
-    ''' </summary>
-    Private Shared Function OpenWizard(ParamArray Captions As String()) As Answers
-        Dim Asked As New Answers(Captions)
-        Forms.Start_Form.Show()
-        Forms.Start_Form.Button_VolSetup.PerformClick()
-        Assert.True(UI.WaitFor(Function() Asked.Asked.Count > 0))
-        Return Asked
-    End Function
-
     ''' <summary>
     ''' From the plugs to the sound settings, the sound panel and its help, and on to the device
     ''' selection.
