@@ -34,8 +34,8 @@ Public Module Globals
     End Property
 
     ' The audio setup wizard. PhaseNo: 0 plugs and sound settings, 1 the recording help of the
-    ' older branch, 2 device selection, 3 test. SLineNo is a source line number, or "M" and the
-    ' number of a destination line used as a whole ("120" once loaded).
+    ' older branch, 3 test. SLineNo is a source line number, or "M" and the number of a
+    ' destination line used as a whole ("120" once loaded).
     Public PhaseNo, CheckNo, Started, Temp, IntercomType, Mic_Input, Mix_Input As Integer
     Public NoMix, AllowClose, UsingProfile, MicSetup, Tested, DoubleInput, UsingM2, BothInputs, Independent, TrialRun As Boolean
     Public Differential As Double
