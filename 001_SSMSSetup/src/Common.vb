@@ -20,7 +20,7 @@ Public Module Common
         Using Request As New Form With {.Name = "Request", .Text = Application.ProductName, .TopMost = TopMost, .AutoSize = True,
                 .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FormBorderStyle = FormBorderStyle.FixedDialog,
                 .StartPosition = FormStartPosition.CenterScreen, .MinimizeBox = False, .MaximizeBox = False, .ShowInTaskbar = False}
-            Dim Layout As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .Padding = New Padding(10)}
+            Dim Layout As New FlowLayoutPanel With {.AutoSize = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .Padding = New Padding(10)}
             If IconType > 0 Then
                 Layout.Controls.Add(New PictureBox With {.Image = {SystemIcons.Information, SystemIcons.Question, SystemIcons.Warning}(IconType - 1).ToBitmap(), .SizeMode = PictureBoxSizeMode.AutoSize})
             End If
