@@ -19,7 +19,11 @@ Public Class HelpTests
         Return DirectCast(Forms.RecordingHelp.Controls.Find(Name, True)(0), Button)
     End Function
 
+    ''' <summary>
+    ''' Clicks a button as the mouse does: it takes the focus, then is clicked.
+    ''' </summary>
     Private Shared Sub Click(ByVal Name As String)
+        Find(Name).Focus()
         Find(Name).PerformClick()
     End Sub
 
@@ -134,13 +138,15 @@ Public Class HelpTests
                    Assert.True(UI.WaitFor(Function() Forms.RecordingHelp.Visible AndAlso Forms.RecordingHelp.Panel_Unblock.Visible))
                    Dim Firewall As RecordingHelp = Forms.RecordingHelp
                    Assert.True(Firewall.AppsNotRun)
+                   Assert.True(Firewall.HorizontalScroll.Visible)
                    Firewall.Close()
                    Assert.True(UI.WaitFor(Function() Not Firewall.Visible))
                    Assert.Equal("Yes", New IniFile(Program.InFolder("SSMS.ini")).GetString("Settings", "RunOnce", ""))
                    Assert.Equal(Program.InFolder("syswimap.exe"), Firewall.Process_syswimap.StartInfo.FileName.Replace("\", "/"))
                    Assert.False(Firewall.Process_syswimap.HasExited)
-                   Forms.Start_Form.IsSetupComplete()
+                   Assert.Equal("Yes", Forms.Start_Form.TextBox_VolSetup.Text)
                    Assert.Equal("Yes", Forms.Start_Form.TextBox_Setup.Text)
+                   Assert.Empty(Application.OpenForms.OfType(Of RecordingHelp)())
                End Sub)
     End Sub
 

@@ -290,6 +290,7 @@ Partial Public Class RecordingHelp
         ' recorded on every path through here, whether or not the companion program is started.
         Ini3 = New IniFile(System.Windows.Forms.Application.StartupPath + "\SSMS.ini")
         Ini3.WriteString("Settings", "RunOnce", "Yes")
+        Start_Form.IsSetupComplete()
         If WinVerNo = 5 Then MirrorInstallation = 1
         ' The companion program is skipped only when the button shows exactly GetText(46). Because
         ' this compares translated text, the button caption must come from that same GetText call

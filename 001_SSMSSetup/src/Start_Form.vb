@@ -46,6 +46,9 @@ Public Class Start_Form
         If RunTheApps Then
             RunTheApps = False
             RecordingHelp.AppsNotRun = True
+            ' Only the firewall panel, wider than the help, is scrolled: the other panels step by
+            ' their buttons, which a form that scrolls to a clicked button would take off their steps.
+            RecordingHelp.AutoScroll = True
             RecordingHelp.Panel_Unblock.Show()
             RecordingHelp.Show()
         End If
