@@ -1,5 +1,6 @@
 ''' <summary>
-''' What both programs use: the user's language, the question dialog, pauses and settings files.
+''' What both programs use: the user's language, the question dialog, pauses, settings files and
+''' the text rendering of their forms.
 ''' This file is compiled into ZalroTra as well.
 ''' </summary>
 Public Module Common
@@ -121,3 +122,20 @@ Public Class IniFile
     End Function
 
 End Class
+
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        ''' <summary>
+        ''' The forms draw their text with GDI+, with which Mono measures and draws self-sizing labels.
+        ''' </summary>
+        Protected Overloads Shared ReadOnly Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
+    End Class
+
+End Namespace

@@ -18,13 +18,6 @@ Namespace My
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
         
-        ' The forms draw their text with GDI+, with which Mono measures and draws self-sizing labels.
-        Protected Overloads Shared ReadOnly Property UseCompatibleTextRendering() As Boolean
-            Get
-                Return True
-            End Get
-        End Property
-
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.SSMS_Setup.Start_Form
