@@ -396,9 +396,12 @@ Public Class WizardTests
                        Shown.Button_Next.PerformClick()
                    Next
                    Assert.False(Shown.Button_Next.Visible)
-                   Assert.Equal(GetVolText(91), Shown.Label_Description.Text)
+                   Assert.Equal(GetVolText(92), Shown.Label_Description.Text)
                    Shown.Button_Previous.PerformClick()
                    Assert.True(Shown.Button_Next.Visible)
+                   Assert.Equal(GetVolText(91), Shown.Label_Description.Text)
+                   Shown.Button_Previous.PerformClick()
+                   Assert.Equal(GetVolText(90), Shown.Label_Description.Text)
                    Wizard.Button_Examples.PerformClick()
                    Assert.False(Shown.Visible)
                    Wizard.Button_Examples.PerformClick()

@@ -100,7 +100,7 @@ Public Class Examples
                 Button_Shadow3.Show()
 
                 Button_Picture.BackgroundImage = My.Resources.HD
-                Label_Description.Text = GetVolText(91)
+                Label_Description.Text = GetVolText(92)
                 Button_Next.Hide()
             End If
         End If
@@ -151,8 +151,11 @@ Public Class Examples
                 Button_Picture.BackgroundImage = My.Resources.SoundMax_mix
                 Label_Description.Text = GetVolText(83)
             ElseIf Counter = 3 Then
-                Label_Description.Text = GetVolText(92)
-                Button_Picture.BackgroundImage = My.Resources.HD
+                Label_Description.Text = GetVolText(90)
+                Button_Picture.BackgroundImage = My.Resources.Realtek2_mic
+            ElseIf Counter = 4 Then
+                Button_Picture.BackgroundImage = My.Resources.Realtek2_mix
+                Label_Description.Text = GetVolText(91)
             End If
         End If
 
