@@ -384,7 +384,7 @@ Public Class WizardTests
     Public Sub ExamplesAreShownAndStepped()
         UI.Run(Sub()
                    Program.Reset()
-                   Dim Asked As Answers = OpenWizard("No", "&OK")
+                   Dim Asked As Answers = OpenWizard("No")
                    Dim Wizard As Volume_Setup = Forms.Volume_Setup
                    GoToDeviceSelection(Wizard)
                    Wizard.Button_Examples.PerformClick()
@@ -407,7 +407,7 @@ Public Class WizardTests
                    Wizard.Button_Examples.PerformClick()
                    Forms.Examples.Button_Close.PerformClick()
                    Assert.False(Forms.Examples.Visible)
-                   Assert.Equal({GetVolText(119), GetVolText(125), GetVolText(125)}, Asked.Asked)
+                   Assert.Equal({GetVolText(119)}, Asked.Asked)
                End Sub)
     End Sub
 

@@ -115,7 +115,7 @@ Partial Public Class Volume_Setup
         If Examples.Visible = False Then
             Examples.Text = GetVolText(49) ''Examples
             ' The example images are in English, so every other language gets a notice first.
-            If DefaultLanguage <> "FRANÇAIS" Then
+            If DefaultLanguage <> "ENGLISH" Then
                 ShowRequest(GetVolText(125), "&OK", "", "", False, 2) ''Example images for English; OK; 
             End If
             Examples.Show()
