@@ -44,12 +44,15 @@ Public Class Info
             ' On a failed start, the wait cursor is cleared at once and the timer is not started.
             Application.UseWaitCursor = False
             Exit Sub
+        Finally
+            myProcess.Dispose()
         End Try
         Timer_ChangeCursor.Start()
     End Sub
 
     Private Sub Timer_ChangeCursor_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_ChangeCursor.Tick
         ' Fires 5000 ms after the page is launched and clears the wait cursor.
+        Timer_ChangeCursor.Stop()
         Application.UseWaitCursor = False
     End Sub
 End Class
