@@ -108,7 +108,7 @@ Public Class message
                 ' Any other answer keeps the text, plus the line break Enter adds.
                 If RetMsg = MySend Then
                     SendMessage()
-                    ClearText = True
+                    ClearText = (TextMessage.Text = Nothing)
                 Else
                     TextMessage.Focus()
                 End If
@@ -120,10 +120,11 @@ Public Class message
         Dim MyLine As String = TextMessage.Text
         If MyLine <> Nothing Then
             Try
-                ' SaveFile replaces any earlier msgin.rtf. A failed save is ignored, and the text
-                ' still moves into the conversation.
+                ' SaveFile replaces any earlier msgin.rtf. On a failed save the text stays in the
+                ' box and does not move into the conversation.
                 TextMessage.SaveFile(SSMDirectory & "\msgin.rtf")
             Catch ex As Exception
+                Exit Sub
             End Try
 
             TextMessage.Text = Nothing
