@@ -22,7 +22,6 @@ Public Module Globals
     ''' </summary>
     Public ShutDown As Boolean
     Public MirrorInstallation As Integer
-    Public Const DEVICE_STATEMASK_ALL As Integer = 15
 
     ''' <summary>
     ''' True until the companion programs have run once (SSMS.ini [Settings] RunOnce=Yes).

@@ -357,7 +357,7 @@ Partial Public Class Volume_Setup
 
         ' The meter is reset to the same base offset that Timer_VolumeLevel_Tick adds the level
         ' to, so it shows silence.
-        Button_Black.Left = ScaleUp(DEVICE_STATEMASK_ALL, False)
+        Button_Black.Left = ScaleUp(15, False)
         LightOn.Hide()
 
         ' Continue becomes available only after the input checks pass step 3.
@@ -625,7 +625,7 @@ Partial Public Class Volume_Setup
             Dim Volumeleft As Integer = VCXWaveIn1.GetVolume(0)
             ' The left-channel level is added to the meter base offset. Read errors are ignored,
             ' and the meter keeps its last position.
-            Button_Black.Left = ScaleUp(DEVICE_STATEMASK_ALL, False) + Volumeleft
+            Button_Black.Left = ScaleUp(15, False) + Volumeleft
             Button_Black.Update()
 
         Catch ex As Exception

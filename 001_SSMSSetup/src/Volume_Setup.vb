@@ -288,8 +288,8 @@ Partial Public Class Volume_Setup
                 dmm_SetMute(10, False) 'Microphone
                 dmm_SetMute(11, False) 'line In
                 dmm_SetVolume(11, 100)    'Line Input
-                dmm_SetMute(DEVICE_STATEMASK_ALL, False)
-                dmm_SetVolume(DEVICE_STATEMASK_ALL, 100)
+                dmm_SetMute(15, False)
+                dmm_SetVolume(15, 100)
             End If
             SLineNo = IniF.GetString("Volume", "SLineNo", Nothing)
             If InStr(SLineNo, "M") > 0 Then
@@ -704,7 +704,7 @@ Partial Public Class Volume_Setup
         If WinVerNo > 5 Then
             iAudioEndpoint.SetMasterVolumeLevelScalar(TrackBar_Test.Value / 100, Guid.Empty)
         Else
-            dmm_SetVolume(DEVICE_STATEMASK_ALL, TrackBar_Test.Value)
+            dmm_SetVolume(15, TrackBar_Test.Value)
         End If
         AllowClose = True
     End Sub
