@@ -37,8 +37,7 @@ Public Class Info
         Me.TopMost = False
         Dim myProcess As New Process
         Try
-            Dim myProcessStartInfo As New ProcessStartInfo(url)
-            myProcess.StartInfo = myProcessStartInfo
+            myProcess.StartInfo = New ProcessStartInfo(url)
             myProcess.Start()
         Catch ex As Exception
             ' On a failed start, the wait cursor is cleared at once and the timer is not started.

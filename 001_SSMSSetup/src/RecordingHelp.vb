@@ -43,21 +43,13 @@ Partial Public Class RecordingHelp
     ''' instructions are hidden.
     ''' </summary>
     Public Sub XRNext()
-        Dim p As System.Drawing.Point
-        Dim x As Integer
-        Dim y As Integer
         Me.WindowState = FormWindowState.Minimized
+        Volume_Setup.Button_Quit.Hide()
+
         ' Both coordinates pass through ScaleUp, with the second argument set differently for X
         ' and Y. The volume window's position therefore follows the same scaling as the rest of
         ' the layout.
-        x = ScaleUp(500, False)
-        y = ScaleUp(400, True)
-        p = New Point
-        p.X = x
-        p.Y = y
-        Volume_Setup.Button_Quit.Hide()
-
-        Volume_Setup.VolWindow.Location = p
+        Volume_Setup.VolWindow.Location = New Point(ScaleUp(500, False), ScaleUp(400, True))
         Volume_Setup.Label_RecordingInstructions.Show()
         Volume_Setup.Label_DeviceToSelect.Show()
         Volume_Setup.ListBox_Mixers.Show()

@@ -37,7 +37,7 @@ Partial Public Class Volume_Setup
 
                 ' The array has one entry per channel of the control. Every channel gets the same
                 ' level, so the balance stays centred.
-                Dim vol2(CType(m_line2.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+                Dim vol2(m_line2.VolumeControl.RawValueMultiplicity - 1) As Integer
 
                 For i As Integer = 0 To vol2.Length - 1
                     vol2(i) = TrackBar_TestMix.Maximum / 2
@@ -45,7 +45,7 @@ Partial Public Class Volume_Setup
                 m_line2.VolumeControl.Values = vol2
             Else
 
-                Dim vol2(CType(s_line2.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+                Dim vol2(s_line2.VolumeControl.RawValueMultiplicity - 1) As Integer
 
                 For i As Integer = 0 To vol2.Length - 1
                     vol2(i) = TrackBar_TestMix.Maximum / 2
@@ -81,13 +81,10 @@ Partial Public Class Volume_Setup
 
         End If
 
-        Dim GuidNull As Guid = Nothing
         If WinVerNo > 5 Then
             ' SetMasterVolumeLevelScalar takes a 0.0-1.0 scalar. A Maximum of 100 gives 50 / 100 =
             ' 0.5. The value stays in range only while Maximum is at most 200.
-            Dim lghdr As Double = TrackBar_Test.Maximum / 2
-            lghdr = lghdr / 100
-            iAudioEndpoint.SetMasterVolumeLevelScalar(lghdr, GuidNull)
+            iAudioEndpoint.SetMasterVolumeLevelScalar(TrackBar_Test.Maximum / 2 / 100, Guid.Empty)
             Dim DevId As Integer = InputIDFromName(DeviceMic)
 
             VCXWaveIn1.Active = False
@@ -102,14 +99,14 @@ Partial Public Class Volume_Setup
         TrackBar1.Value = TrackBar1.Maximum / 2
         ' SLineNo 120 selects m_line; any other value uses s_line.
         If SLineNo = 120 Then
-            Dim vol2(CType(m_line.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+            Dim vol2(m_line.VolumeControl.RawValueMultiplicity - 1) As Integer
 
             For i As Integer = 0 To vol2.Length - 1
                 vol2(i) = TrackBar1.Maximum / 2
             Next
             m_line.VolumeControl.Values = vol2
         Else
-            Dim vol2(CType(s_line.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+            Dim vol2(s_line.VolumeControl.RawValueMultiplicity - 1) As Integer
 
             For i As Integer = 0 To vol2.Length - 1
                 vol2(i) = TrackBar1.Maximum / 2
@@ -287,14 +284,14 @@ Partial Public Class Volume_Setup
             TrackBar_Test.Value = OutputPosition
             TrackBar_TestMix.Maximum = TrackBar1.Maximum
             If SLineNo = 120 Then
-                Dim vol2(CType(m_line.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+                Dim vol2(m_line.VolumeControl.RawValueMultiplicity - 1) As Integer
 
                 For i As Integer = 0 To vol2.Length - 1
                     vol2(i) = InputPosition
                 Next
                 m_line.VolumeControl.Values = vol2
             Else
-                Dim vol2(CType(s_line.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+                Dim vol2(s_line.VolumeControl.RawValueMultiplicity - 1) As Integer
 
                 For i As Integer = 0 To vol2.Length - 1
                     vol2(i) = InputPosition

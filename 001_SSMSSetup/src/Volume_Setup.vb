@@ -238,11 +238,7 @@ Partial Public Class Volume_Setup
             ' mark the wizard as being in the profile test phase.
             MicSetup = True
             If WinVerNo = 5 Then
-                Dim i As Integer
-                Dim n As String
-                n = IniF.GetString("Volume", "OutputVol", Nothing)
-                i = CInt(n)
-                dmm_SetVolume(10, i)
+                dmm_SetVolume(10, CInt(IniF.GetString("Volume", "OutputVol", Nothing)))
                 Mic_Input = CInt(IniF.GetString("Volume", "RecSource", Nothing))
             End If
             Label_RecordingInstructions.Hide()
@@ -710,7 +706,7 @@ Partial Public Class Volume_Setup
     End Sub
 
     Private Sub SetLevel(ByVal Line As MixerLine, ByVal Level As Integer)
-        Dim Values(CType(Line.VolumeControl, MixerControl).RawValueMultiplicity - 1) As Integer
+        Dim Values(Line.VolumeControl.RawValueMultiplicity - 1) As Integer
         For i As Integer = 0 To Values.Length - 1
             Values(i) = Level
         Next
