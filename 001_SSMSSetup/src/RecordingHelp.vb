@@ -93,7 +93,7 @@ Partial Public Class RecordingHelp
     ''' card info labels are filled in both cases.
     ''' </summary>
     Private Sub SetLabels()
-        Dim c As Boolean
+        Dim Spanish As Boolean
         ' Versions above 5 take the newer images and text 51, and every other value takes the XP
         ' images and text 52. The layout choice below tests for equality with 5, so a value below
         ' 5 gets the XP images here but the newer layout's text there.
@@ -107,10 +107,10 @@ Partial Public Class RecordingHelp
             Label_Exceptions.Text = GetText(52)
         End If
 
-        ' c is True only for the exact string "ESPAÑOL". Each Next label is then moved 32 pixels
-        ' left. The shifts add up on every call, so a second call to SetLabels on the same form
-        ' moves them another 32 pixels.
-        c = (DefaultLanguage = "ESPAÑOL")
+        ' Spanish is True only for the exact string "ESPAÑOL". Each Next label is then moved 32
+        ' pixels left. The shifts add up on every call, so a second call to SetLabels on the same
+        ' form moves them another 32 pixels.
+        Spanish = (DefaultLanguage = "ESPAÑOL")
         Label_USB.Text = GetVolText(131)
         If WinVerNo = 5 Then
             Label_info.Text = GetVolText(56)
@@ -130,22 +130,22 @@ Partial Public Class RecordingHelp
 
 
             Label_XPNext1.Text = GetVolText(32)
-            If c Then Label_XPNext1.Left -= 32
+            If Spanish Then Label_XPNext1.Left -= 32
 
             Label_XPNext2.Text = GetVolText(32)
-            If c Then Label_XPNext2.Left -= 32
+            If Spanish Then Label_XPNext2.Left -= 32
 
             Label_XPNext3.Text = GetVolText(32)
-            If c Then Label_XPNext3.Left -= 32
+            If Spanish Then Label_XPNext3.Left -= 32
 
             Label_XPNext4.Text = GetVolText(32)
-            If c Then Label_XPNext4.Left -= 32
+            If Spanish Then Label_XPNext4.Left -= 32
 
             Label_XPNext5.Text = GetVolText(32)
-            If c Then Label_XPNext5.Left -= 32
+            If Spanish Then Label_XPNext5.Left -= 32
 
             Label_XPNext6.Text = GetVolText(32)
-            If c Then Label_XPNext6.Left -= 32
+            If Spanish Then Label_XPNext6.Left -= 32
 
             Label_XRBack1.Text = GetVolText(96)
             Label_XRBack2.Text = GetVolText(96)
@@ -154,22 +154,22 @@ Partial Public Class RecordingHelp
             Label_XRBack5.Text = GetVolText(96)
 
             Label_XRNext1.Text = GetVolText(32)
-            If c Then Label_XRNext1.Left -= 32
+            If Spanish Then Label_XRNext1.Left -= 32
 
             Label_XRNext2.Text = GetVolText(32)
-            If c Then Label_XRNext2.Left -= 32
+            If Spanish Then Label_XRNext2.Left -= 32
 
             Label_XRNext3.Text = GetVolText(32)
-            If c Then Label_XRNext3.Left -= 32
+            If Spanish Then Label_XRNext3.Left -= 32
 
             Label_XRNext4.Text = GetVolText(32)
-            If c Then Label_XRNext4.Left -= 32
+            If Spanish Then Label_XRNext4.Left -= 32
 
             Label_XRNext5.Text = GetVolText(32)
-            If c Then Label_XRNext5.Left -= 32
+            If Spanish Then Label_XRNext5.Left -= 32
 
             Label_XRNext6.Text = GetVolText(32)
-            If c Then Label_XRNext6.Left -= 32
+            If Spanish Then Label_XRNext6.Left -= 32
 
             Label_XP1.Text = GetVolText(68)
             Label_XP2.Text = GetVolText(69)
@@ -204,34 +204,34 @@ Partial Public Class RecordingHelp
             Label_BackB.Text = GetVolText(96)
 
             Label_Next1.Text = GetVolText(32)
-            If c Then Label_Next1.Left -= 32
+            If Spanish Then Label_Next1.Left -= 32
 
             Label_Next2.Text = GetVolText(32)
-            If c Then Label_Next2.Left -= 32
+            If Spanish Then Label_Next2.Left -= 32
 
             Label_Next3.Text = GetVolText(32)
-            If c Then Label_Next3.Left -= 32
+            If Spanish Then Label_Next3.Left -= 32
 
             Label_Next4.Text = GetVolText(32)
-            If c Then Label_Next4.Left -= 32
+            If Spanish Then Label_Next4.Left -= 32
 
             Label_Next5.Text = GetVolText(32)
-            If c Then Label_Next5.Left -= 32
+            If Spanish Then Label_Next5.Left -= 32
 
             Label_Next6.Text = GetVolText(32)
-            If c Then Label_Next6.Left -= 32
+            If Spanish Then Label_Next6.Left -= 32
 
             Label_Next7.Text = GetVolText(32)
-            If c Then Label_Next7.Left -= 32
+            If Spanish Then Label_Next7.Left -= 32
 
             Label_Next8.Text = GetVolText(32)
-            If c Then Label_Next8.Left -= 32
+            If Spanish Then Label_Next8.Left -= 32
 
             Label_Next9.Text = GetVolText(32)
-            If c Then Label_Next9.Left -= 32
+            If Spanish Then Label_Next9.Left -= 32
 
             Label_Next10.Text = GetVolText(32)
-            If c Then Label_Next10.Left -= 32
+            If Spanish Then Label_Next10.Left -= 32
 
             ' The last step of the newer layout reads as Next while Volume_Setup is showing.
             ' Otherwise it uses text 94, the same text given to Label_DefClose, as the step that
@@ -241,7 +241,7 @@ Partial Public Class RecordingHelp
             Else
                 Label_Next11.Text = GetVolText(94)
             End If
-            If c Then Label_Next11.Left -= 32
+            If Spanish Then Label_Next11.Left -= 32
 
             Label1.Text = GetVolText(57)
             Label10.Text = GetVolText(58)
@@ -274,14 +274,14 @@ Partial Public Class RecordingHelp
     End Sub
 
     Private Sub RunMyApps()
-        Dim Ini3 As IniFile
+        Dim IniF As IniFile
         ' This must be cleared before Me.Close below. Close raises FormClosing, and a flag still
         ' True would cancel that close and call this method again.
         AppsNotRun = False
         ' RunOnce=Yes goes into SSMS.ini in the startup folder before the window closes, so it is
         ' recorded on every path through here, whether or not the companion program is started.
-        Ini3 = New IniFile(System.Windows.Forms.Application.StartupPath + "\SSMS.ini")
-        Ini3.WriteString("Settings", "RunOnce", "Yes")
+        IniF = New IniFile(System.Windows.Forms.Application.StartupPath + "\SSMS.ini")
+        IniF.WriteString("Settings", "RunOnce", "Yes")
         Start_Form.IsSetupComplete()
         If WinVerNo = 5 Then MirrorInstallation = 1
         ' The companion program is skipped only when the button shows exactly GetText(46). Because

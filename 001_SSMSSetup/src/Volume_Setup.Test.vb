@@ -409,19 +409,19 @@ Partial Public Class Volume_Setup
         If CheckNo = 0 Then
 
             If Tested = False Then
-                Dim Testme As Boolean
+                Dim MixHasData As Boolean
 
                 ' If the second input wrote any data while the microphone recorded, the inputs are
                 ' treated as independent and IntercomType becomes 5.
                 If VCXWaveIn2.DataSizeOut = 0 Then
-                    Testme = False
+                    MixHasData = False
 
                 Else
-                    Testme = True
+                    MixHasData = True
                 End If
 
                 EndRecord()
-                If Testme = True Then
+                If MixHasData = True Then
 
                     IntercomType = 5
                     CheckBox_Independent.Checked = True
@@ -689,8 +689,8 @@ Partial Public Class Volume_Setup
         Instruction = Instruction.Trim
         ' Text 45 must contain at least two words split by single spaces. Its second word has its
         ' first letter uppercased.
-        Dim AllInstucts() As String = Instruction.Split(" ")
-        Instruction = AllInstucts(1).Trim
+        Dim AllInstructs() As String = Instruction.Split(" ")
+        Instruction = AllInstructs(1).Trim
 
         ' The word length must be 1-255. Byte overflows on longer words, and an empty word makes
         ' Length -= 1 throw OverflowException.
